@@ -20,9 +20,9 @@ Public Class Mod_Studio
     Dim zählen3 As Integer = 0
 
     Private Sub Mod_Studio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Button11_Click reads this same file name when "ModStudioLog" is selected, so both must
-        ' be changed together.
-        My.Application.Log.DefaultFileLogWriter.BaseFileName = IO.Path.Combine(Application.StartupPath, "ModStudio - log.log")
+        ' The writer appends ".log", so the file is "ModStudio - log.log", the name Button11_Click
+        ' reads when "ModStudioLog" is selected; both must be changed together.
+        My.Application.Log.DefaultFileLogWriter.BaseFileName = IO.Path.Combine(Application.StartupPath, "ModStudio - log")
         My.Application.Log.DefaultFileLogWriter.AutoFlush = True
 
         My.Application.Log.WriteEntry("ModStudio17 v" & version & " gestartet...", TraceEventType.Information, 1)
@@ -192,7 +192,7 @@ Public Class Mod_Studio
                 num_price.Value = CInt(mod_price)
 
 
-                num_paytoday.Text = docxml.Descendants("vehicle").Elements("storeData").Elements("dailyUpkeep").Value
+                num_paytoday.Value = CInt(docxml.Descendants("vehicle").Elements("storeData").Elements("dailyUpkeep").Value)
                 info_daypay.Text = "Kosten pro Tag: " & num_paytoday.Text
 
 
@@ -300,7 +300,7 @@ Public Class Mod_Studio
 
         For Each modFile In modFileList
 
-            CheckedListBox1.Items.Add(modFile)
+            CheckedListBox1.Items.Add(modFile.Name)
 
         Next
 
@@ -313,7 +313,7 @@ Public Class Mod_Studio
 
         For Each modFile2 As System.IO.FileInfo In deakM
 
-            CheckedListBox1.Items.Add(modFile2)
+            CheckedListBox1.Items.Add(modFile2.Name)
 
         Next
 
@@ -505,8 +505,9 @@ Public Class Mod_Studio
                 Item.ForeColor = Color.DarkRed
             ElseIf Item.SubItems(0).Text.Contains("//" & Now() & "\\") Then
                 Item.ForeColor = Color.DarkRed
+            Else
+                Item.SubItems(0).BackColor = Color.DarkGreen
             End If
-            Item.SubItems(0).BackColor = Color.DarkGreen
 
         Next
 
