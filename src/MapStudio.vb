@@ -10,6 +10,14 @@ Public Class MapStudio
         ProgressBar2.Visible = False
     End Sub
 
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         mapfolder22.Description = "Wähle den Hauptordner aus in dem sich die map Befindet."
         If mapfolder22.ShowDialog() = Windows.Forms.DialogResult.OK Then

@@ -111,6 +111,14 @@ Public Class SaveGame
 
     End Sub
 
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
         Dim cplcowwater As XDocument = XDocument.Load(FolderBrowserDialog1.SelectedPath + "/vehicles.xml")
