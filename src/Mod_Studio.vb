@@ -426,6 +426,7 @@ Public Class Mod_Studio
                 Label18.Visible = False
                 Button8.Enabled = True
                 Button9.Enabled = True
+                Button11.Enabled = True
             End If
 
         End If
@@ -539,6 +540,7 @@ Public Class Mod_Studio
                 Label20.Visible = False
                 Button8.Enabled = True
                 Button9.Enabled = True
+                Button11.Enabled = True
             End If
 
         End If

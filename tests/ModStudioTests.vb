@@ -134,7 +134,7 @@ Public Class ModStudioTests
             Assert.Equal(game, form.TextBox1.Text)
             Assert.Equal(game, form.TextBox2.Text)
             Assert.Equal(game, MySettings.Default.lspath)
-            Assert.True(form.Button6.Enabled AndAlso form.Button8.Enabled AndAlso form.Button9.Enabled)
+            Assert.True(form.Button6.Enabled AndAlso form.Button8.Enabled AndAlso form.Button9.Enabled AndAlso form.Button11.Enabled)
         End Using
         Dim other = CopyStubs("game")
         Using form = Open("")
@@ -144,7 +144,7 @@ Public Class ModStudioTests
             Assert.Equal(other, form.TextBox1.Text)
             Assert.Equal(other, form.TextBox2.Text)
             Assert.Equal(other, MySettings.Default.lspath)
-            Assert.True(form.Button6.Enabled AndAlso form.Button8.Enabled AndAlso form.Button9.Enabled)
+            Assert.True(form.Button6.Enabled AndAlso form.Button8.Enabled AndAlso form.Button9.Enabled AndAlso form.Button11.Enabled)
         End Using
     End Sub
 
