@@ -126,26 +126,19 @@ Public Class ModStudioTests
 
     <Fact>
     Public Sub PfadAendernOnBothTabsSavesTheFolderAndEnablesTheButtons()
-        Dim game = CopyStubs("game")
-        Using form = Open("")
-            form.TabControl1.SelectedTab = form.ModControl
-            form.FolderBrowserDialog2.SelectedPath = game
-            Answering(Sub() form.Button7.PerformClick())
-            Assert.Equal(game, form.TextBox1.Text)
-            Assert.Equal(game, form.TextBox2.Text)
-            Assert.Equal(game, MySettings.Default.lspath)
-            Assert.True(form.Button6.Enabled AndAlso form.Button8.Enabled AndAlso form.Button9.Enabled AndAlso form.Button11.Enabled)
-        End Using
-        Dim other = CopyStubs("game")
-        Using form = Open("")
-            form.TabControl1.SelectedTab = form.ModLog
-            form.FolderBrowserDialog2.SelectedPath = other
-            Answering(Sub() form.Button10.PerformClick())
-            Assert.Equal(other, form.TextBox1.Text)
-            Assert.Equal(other, form.TextBox2.Text)
-            Assert.Equal(other, MySettings.Default.lspath)
-            Assert.True(form.Button6.Enabled AndAlso form.Button8.Enabled AndAlso form.Button9.Enabled AndAlso form.Button11.Enabled)
-        End Using
+        For Each pick In {Function(f As Mod_Studio) f.Button7, Function(f As Mod_Studio) f.Button10}
+            Dim game = CopyStubs("game")
+            Using form = Open("")
+                Dim button = pick(form)
+                form.TabControl1.SelectedTab = CType(button.Parent, TabPage)
+                form.FolderBrowserDialog2.SelectedPath = game
+                Answering(Sub() button.PerformClick())
+                Assert.Equal(game, form.TextBox1.Text)
+                Assert.Equal(game, form.TextBox2.Text)
+                Assert.Equal(game, MySettings.Default.lspath)
+                Assert.True(form.Button6.Enabled AndAlso form.Button8.Enabled AndAlso form.Button9.Enabled AndAlso form.Button11.Enabled)
+            End Using
+        Next
     End Sub
 
     <Fact>
