@@ -5,6 +5,8 @@ Public Class ModStudioTests
     Private Shared Function Open(lspath As String) As Mod_Studio
         MySettings.Default.lspath = lspath
         Dim form As New Mod_Studio()
+        ' Mono's NotifyIcon doesn't join the form's components, and its finalizer crashes the run.
+        AddHandler form.Disposed, Sub() form.NotifyIcon1.Dispose()
         form.Show()
         Return form
     End Function
