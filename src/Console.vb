@@ -6,11 +6,13 @@ Public Class Console
     End Sub
     Private Sub Console_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim path As String = Replace(ModCheckFolder1.FileName, ModCheckFolder1.SafeFileName, "")
-        MsgBox(path)
-        Dim aa$ = explode2String(path, "\", 2)
-        MsgBox(aa)
-        CheckFile("C:\Users\modder\Desktop\FS17_kirovetsK700A\shared\pissen.cml")
+        If ModCheckFolder1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim path As String = Replace(Replace(ModCheckFolder1.FileName, ModCheckFolder1.SafeFileName, ""), "/", "\")
+            MsgBox(path)
+            Dim aa$ = explode2String(path, "\", 2)
+            MsgBox(aa)
+            CheckFile("C:\Users\modder\Desktop\FS17_kirovetsK700A\shared\pissen.cml")
+        End If
 
 
     End Sub

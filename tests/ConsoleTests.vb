@@ -1,21 +1,17 @@
 Public Class ConsoleTests
 
     <Fact>
-    Public Sub Explode2StringDropsTheLastPieces()
-        Using form As New ModStudio17.Console()
-            Assert.Equal("C:\a\b\", form.explode2String("C:\a\b\c\", "\", 2))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub CheckFileShowsEachReferenceOfTheModel()
+    Public Sub StartAsksForTheModelAndShowsItsFoldersAndReferences()
         Dim folder = CopyStubs()
         Using form As New ModStudio17.Console()
             form.ModCheckFolder1.FileName = folder & "/model.i3d"
-            Dim result As Boolean = True
-            Dim shown = Answering(Sub() result = form.CheckFile(""))
-            Assert.Equal({folder.Replace("/", "\") & "\", "textures\diffuse.dds", "shared\normal.dds"}, shown)
-            Assert.False(result)
+            Dim shown = Answering(Sub() form.Show())
+            Dim path = folder.Replace("/", "\") & "\"
+            Assert.Equal({path, IO.Path.GetDirectoryName(folder).Replace("/", "\") & "\", path, "textures\diffuse.dds", "shared\normal.dds"}, shown)
+        End Using
+        Using form As New ModStudio17.Console()
+            Assert.Empty(Answering(Sub() form.Show(), DialogResult.Cancel))
+            Assert.True(form.Visible)
         End Using
     End Sub
 

@@ -22,10 +22,10 @@ Friend Module Helpers
     End Function
 
     ''' <summary>
-    ''' Runs act while every modal window (MsgBox, folder dialog) is answered with OK, and returns
+    ''' Runs act while every modal window (MsgBox, file or folder dialog) is answered (OK unless said), and returns
     ''' the texts of the message boxes shown.
     ''' </summary>
-    Friend Function Answering(act As Action) As List(Of String)
+    Friend Function Answering(act As Action, Optional answer As DialogResult = DialogResult.OK) As List(Of String)
         Dim shown As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
@@ -33,9 +33,15 @@ Friend Module Helpers
                 For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal).ToList()
                     Dim text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                     If text IsNot Nothing AndAlso f.DialogResult = DialogResult.None Then shown.Add(CStr(text.GetValue(f)))
+                    ' A file dialog keeps the chosen file only when its Open button answers it.
+                    Dim owner = f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic)
+                    If answer = DialogResult.OK AndAlso owner IsNot Nothing AndAlso TypeOf owner.GetValue(f) Is FileDialog Then
+                        f.AcceptButton.PerformClick()
+                        Continue For
+                    End If
                     ' A folder dialog is shown again with the answer of its last showing still set.
                     f.DialogResult = DialogResult.None
-                    f.DialogResult = DialogResult.OK
+                    f.DialogResult = answer
                 Next
             End Sub
         timer.Start()
