@@ -144,6 +144,7 @@ Public Class Mod_Studio
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        NotifyIcon1.Dispose()
         Me.Close()
     End Sub
 

@@ -162,6 +162,21 @@ Public Class ModStudioTests
     End Sub
 
     <Fact>
+    Public Sub XAfterLogAuslesenClosesTheFormWithItsNotifyIcon()
+        MySettings.Default.lspath = CopyStubs("game")
+        Dim form As New Mod_Studio()
+        Dim iconDisposed = False
+        AddHandler form.NotifyIcon1.Disposed, Sub() iconDisposed = True
+        form.Show()
+        form.TabControl1.SelectedTab = form.ModLog
+        form.ComboBox1.SelectedIndex = 0
+        form.Button11.PerformClick()
+        form.Button1.PerformClick()
+        Assert.True(form.IsDisposed)
+        Assert.True(iconDisposed)
+    End Sub
+
+    <Fact>
     Public Sub LogAuslesenReadsTheOwnLogWithEachStart()
         Dim read = Function()
                        Using form = Open(CopyStubs("game"))
