@@ -46,7 +46,7 @@ Partial Class Console
         'ModCheckFolder1
         '
         Me.ModCheckFolder1.FileName = "I3D"
-        Me.ModCheckFolder1.Filter = "*.I3D |"
+        Me.ModCheckFolder1.Filter = "*.I3D|*.i3d"
         Me.ModCheckFolder1.Title = "Wähle jetzt Bitte die I3D aus!"
         '
         'Console

@@ -11,7 +11,7 @@ Public Class Console
             MsgBox(path)
             Dim aa$ = explode2String(path, "\", 2)
             MsgBox(aa)
-            CheckFile("C:\Users\modder\Desktop\FS17_kirovetsK700A\shared\pissen.cml")
+            CheckFile(ModCheckFolder1.FileName)
         End If
 
 
@@ -30,9 +30,9 @@ Public Class Console
         Return vstring
     End Function
     Function CheckFile(vfile As String) As Boolean
-        Dim path As String = Replace(Replace(ModCheckFolder1.FileName, ModCheckFolder1.SafeFileName, ""), "/", "\")
+        Dim path As String = Replace(Replace(vfile, IO.Path.GetFileName(vfile), ""), "/", "\")
         MsgBox(path)
-        Dim xdoc As XDocument = XDocument.Load(ModCheckFolder1.FileName)
+        Dim xdoc As XDocument = XDocument.Load(vfile)
         For Each item As XElement In xdoc.Descendants("File")
             ' Without a filename attribute this is Nothing, and .Value throws.
             Dim filenLink As XAttribute = item.Attribute("filename")
@@ -41,10 +41,14 @@ Public Class Console
 
             If aa = 0 Then
             Else
-                ss = Replace(ss, "..\", "")
+                ' Each "..\" drops the folder before it, so the reference keeps its real folder.
+                Do While aa > 0
+                    ss = explode2String(Strings.Left(ss, aa - 1), "\", 2) & Mid(ss, aa + 3)
+                    aa = InStr(1, ss, "..\", CompareMethod.Text)
+                Loop
             End If
-            ' Cutting the folder prefix leaves each reference relative to the model's folder.
-            ' Every "..\" was stripped above, not resolved.
+            ' Cutting the folder prefix leaves each reference inside the model's folder relative to
+            ' it; one outside it keeps its full path.
             ss = Replace(ss, path, "")
             MsgBox(ss)
         Next

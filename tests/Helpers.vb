@@ -23,7 +23,7 @@ Friend Module Helpers
 
     ''' <summary>
     ''' Runs act while every modal window (MsgBox, file or folder dialog) is answered (OK unless said), and returns
-    ''' the texts of the message boxes shown.
+    ''' the texts of the message boxes shown, and "Dialog" for each showing of a file or folder dialog.
     ''' </summary>
     Friend Function Answering(act As Action, Optional answer As DialogResult = DialogResult.OK) As List(Of String)
         Dim shown As New List(Of String)
@@ -33,6 +33,7 @@ Friend Module Helpers
                 For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal).ToList()
                     Dim text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                     If text IsNot Nothing AndAlso f.DialogResult = DialogResult.None Then shown.Add(CStr(text.GetValue(f)))
+                    If text Is Nothing Then shown.Add("Dialog")
                     ' A file dialog keeps the chosen file only when its Open button answers it.
                     Dim owner = f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic)
                     If answer = DialogResult.OK AndAlso owner IsNot Nothing AndAlso TypeOf owner.GetValue(f) Is FileDialog Then
