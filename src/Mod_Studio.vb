@@ -55,7 +55,8 @@ Public Class Mod_Studio
         '   ModClean - Start
         ' ***************************************************
 
-        If System.IO.Directory.Exists(TextBox1.Text & "\Deaktivierte mods") Then
+        ' With no game folder chosen yet there is nothing to create it in.
+        If TextBox1.Text = "" OrElse System.IO.Directory.Exists(TextBox1.Text & "\Deaktivierte mods") Then
         Else
             System.IO.Directory.CreateDirectory(TextBox1.Text & "\Deaktivierte mods") 'Hier wird der pfad angelegt der oben in klammern steht :)
         End If
@@ -155,9 +156,6 @@ Public Class Mod_Studio
     Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
         Try
 
-            ' Saving is enabled before the dialog opens, so it stays enabled when the dialog is
-            ' cancelled.
-            Button5.Enabled = True
             If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
                 modselect.ForeColor = Color.Green
 
@@ -175,8 +173,8 @@ Public Class Mod_Studio
 
                 Dim docxml As XDocument
                 docxml = XDocument.Load(FolderBrowserDialog1.SelectedPath & "/" & ersterwert)
-                ' A file without an XML declaration leaves Declaration as Nothing, and this line
-                ' then lands in the Catch below.
+                ' A file without an XML declaration gets one, so the lines below can set it.
+                If docxml.Declaration Is Nothing Then docxml.Declaration = New XDeclaration("1.0", "utf-8", "no")
                 docxml.Declaration.Standalone = "no"
                 docxml.Declaration.Encoding = "utf-8"
                 docxml.Declaration.Version = "1.0"
@@ -212,7 +210,7 @@ Public Class Mod_Studio
                     num_fuel.Value = CInt(infofuel)
                 End If
 
-                Dim capacity = docxml.Descendants("vehicle").Elements("fillUnits").Elements("fillUnit").Select(Function(d) d.Attribute("capacity").Value) ' Funktioniert
+                Dim capacity = docxml.Descendants("vehicle").Elements("fillUnits").Elements("fillUnit").Select(Function(d) d.Attribute("capacity")?.Value) ' Funktioniert
                 Dim info = capacity.FirstOrDefault
                 If info = "" Then
                     info_capacity.Text = "Keine Angaben Vorhanden!"
@@ -243,6 +241,8 @@ Public Class Mod_Studio
                     info_needpower.Text = "Benötigte Zugkraft: " & needpower
                     num_needpower.Value = CInt(needpower)
                 End If
+                ' Speichern writes num_ps back to specs/power, so it holds the file's value.
+                num_ps.Value = CInt(docxml.Descendants("vehicle").Elements("specs").Elements("power").Value)
 
                 Dim docxml2 As XDocument
                 docxml2 = XDocument.Load(FolderBrowserDialog1.SelectedPath & "/" & ersterwert)
@@ -263,15 +263,17 @@ Public Class Mod_Studio
                     hard.Text = "Keine Daten Verfügbar"
                     num_hard.Enabled = False
                 End If
+                ' Saving is enabled only once a mod has loaded, so path_save names its file.
+                Button5.Enabled = True
 
             End If
             My.Application.Log.WriteEntry(FolderBrowserDialog1.SelectedPath & " Erfolgreich geladen!", TraceEventType.Information, 2)
         Catch ex As Exception
             My.Application.Log.WriteEntry("Fehler!" & ex.Message, TraceEventType.Information, 2)
             MsgBox("Ist dies Wirklich ein entpackter MOD? Maps,Gepackte datein werden nicht Unterstützt..." & ex.Message)
-            If FolderBrowserDialog1.ShowDialog = DialogResult.Abort Or FolderBrowserDialog1.ShowDialog = DialogResult.Cancel Then
-                modselect.ForeColor = Color.Orange
-            End If
+            ' The mod is not loaded, so its fields may not be saved into path_save.
+            Button5.Enabled = False
+            modselect.ForeColor = Color.Orange
 
         End Try ' ModInformationen Auslesen - Stop
 
@@ -404,7 +406,8 @@ Public Class Mod_Studio
         ' ***************************************************
         ' Hier wird der pfad geändert falls er unbedingt geändert werden muss :)
 
-        If FolderBrowserDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        Dim auswahl = FolderBrowserDialog2.ShowDialog()
+        If auswahl = Windows.Forms.DialogResult.OK Then
             TextBox1.Text = FolderBrowserDialog2.SelectedPath
             TextBox2.Text = FolderBrowserDialog2.SelectedPath
             ' Save writes lspath to the user settings so the next start loads it into TextBox1 and
@@ -431,7 +434,7 @@ Public Class Mod_Studio
             End If
 
         End If
-        If FolderBrowserDialog2.ShowDialog() = Windows.Forms.DialogResult.Abort Or FolderBrowserDialog2.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+        If auswahl = Windows.Forms.DialogResult.Abort Or auswahl = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
 
@@ -517,7 +520,8 @@ Public Class Mod_Studio
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
 
-        If FolderBrowserDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        Dim auswahl = FolderBrowserDialog2.ShowDialog()
+        If auswahl = Windows.Forms.DialogResult.OK Then
             TextBox1.Text = FolderBrowserDialog2.SelectedPath
             TextBox2.Text = FolderBrowserDialog2.SelectedPath
             My.Settings.lspath = TextBox1.Text
@@ -545,7 +549,7 @@ Public Class Mod_Studio
             End If
 
         End If
-        If FolderBrowserDialog2.ShowDialog() = Windows.Forms.DialogResult.Abort Or FolderBrowserDialog2.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+        If auswahl = Windows.Forms.DialogResult.Abort Or auswahl = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
     End Sub
@@ -573,12 +577,12 @@ Public Class Mod_Studio
 
         ' refr points to the same XDocument as doc, so the capacity change made here is part of
         ' the doc.Save below.
-        Dim parent = refr.Element("vehicle").Element("fillUnits").Element("fillUnit")
-        If parent.ToString = "" Then
+        Dim parent = refr.Elements("vehicle").Elements("fillUnits").Elements("fillUnit").FirstOrDefault
+        If parent Is Nothing Then
         Else
             Dim attributes As XAttribute
             attributes = parent.Attribute("capacity")
-            If attributes.ToString = "" Then
+            If attributes Is Nothing Then
                 num_capacity.Enabled = False
             Else
                 Dim wert As String = num_capacity.Value.ToString
@@ -600,6 +604,7 @@ Public Class Mod_Studio
         End Try
 
 
+        If doc.Declaration Is Nothing Then doc.Declaration = New XDeclaration("1.0", "utf-8", Nothing)
         doc.Declaration.Encoding = "utf-8"
         doc.Save(path_save.Text)
         ifsave.ForeColor = Color.Orange
@@ -608,14 +613,14 @@ Public Class Mod_Studio
         TextBox3.Text = File.ReadAllText(path_save.Text)
         Dim zeichen As String = "&gt;"
         ' doc.Save writes every ">" in text content as "&gt;". This pass turns each one back into
-        ' ">" and rewrites the file. The replace covers the whole text, so only the first
-        ' iteration changes anything; the later ones write the same content again.
+        ' ">" and rewrites the file. The replace covers the whole text, so one iteration does it;
+        ' going on for every character would rewrite the whole file once per character.
         For Each a As Char In TextBox3.Text
             zeichen = a
             Dim source2 As String = TextBox3.Text.Replace("&gt;", ">") 'größer zeichen ersetzen
             TextBox3.Text = source2 'größer zeichen ersetzen
             My.Computer.FileSystem.WriteAllText(path_save.Text, source2, False)
-
+            Exit For
         Next
         My.Application.Log.WriteEntry("Mod wurde erfolgreich gespeichert!", TraceEventType.Information, 2)
         ifsave.ForeColor = Color.Green

@@ -71,37 +71,67 @@ Public Class ModStudioTests
         vehicle.Root.Element("fuelCapacity").Remove()
         vehicle.Save(modDir & "/vehicles/tractor.xml")
         Using form = Open("")
+            Answering(Sub() form.Button3.PerformClick(), DialogResult.Cancel)
+            Assert.False(form.Button5.Enabled)
             form.FolderBrowserDialog1.SelectedPath = modDir
             Answering(Sub() form.Button3.PerformClick())
             Assert.Equal("Keine Angabe Vorhanden", form.info_fuel.Text)
             Assert.False(form.num_fuel.Enabled)
+            Assert.True(form.Button5.Enabled)
 
             Dim errors = OwnLog().Count(Function(l) l.Contains("Fehler!"))
             form.FolderBrowserDialog1.SelectedPath = CopyStubs("game")
             Dim shown = Answering(Sub() form.Button3.PerformClick())
-            Assert.StartsWith("Ist dies Wirklich ein entpackter MOD?", shown.Single())
+            Assert.Equal("Dialog", shown(0))
+            Assert.StartsWith("Ist dies Wirklich ein entpackter MOD?", shown(1))
+            Assert.Equal(2, shown.Count)
             Assert.Equal(errors + 1, OwnLog().Count(Function(l) l.Contains("Fehler!")))
+            Assert.False(form.Button5.Enabled)
+            Assert.Equal(Color.Orange, form.modselect.ForeColor)
         End Using
     End Sub
 
-    <Fact>
-    Public Sub SpeichernWritesTheChangedValuesAndKeepsGreaterThan()
+    ''' <summary>
+    ''' Loads a copy of stubs/mod changed by edit, changes price, name and capacity, saves, and returns the saved text.
+    ''' </summary>
+    Private Shared Function Save(edit As Action(Of XDocument)) As String
         Dim modDir = CopyStubs("mod")
+        Dim vehicle = XDocument.Load(modDir & "/vehicles/tractor.xml")
+        edit(vehicle)
+        File.WriteAllText(modDir & "/vehicles/tractor.xml", vehicle.Declaration?.ToString() & vehicle.ToString())
         Using form = Open("")
             form.FolderBrowserDialog1.SelectedPath = modDir
             Answering(Sub() form.Button3.PerformClick())
             form.num_price.Value = 90000
             form.txt_modname.Text = "Renamed Tractor"
+            form.num_capacity.Value = 300
+            Dim watch = Stopwatch.StartNew()
             form.Button5.PerformClick()
+            Assert.InRange(watch.ElapsedMilliseconds, 0, 3000)
             Assert.Equal(Color.Green, form.ifsave.ForeColor)
         End Using
-        Dim saved = File.ReadAllText(modDir & "/vehicles/tractor.xml")
-        Dim storeData = XDocument.Parse(saved).Root.Element("storeData")
-        Assert.Equal("90000", storeData.Element("price").Value)
-        Assert.Equal("Renamed Tractor", storeData.Element("name").Value)
-        Assert.Equal("45", storeData.Element("dailyUpkeep").Value)
+        Return File.ReadAllText(modDir & "/vehicles/tractor.xml")
+    End Function
+
+    <Fact>
+    Public Sub SpeichernWritesTheChangedValuesAndKeepsTheOthers()
+        ' A long file, as real vehicle files are.
+        Dim saved = Save(Sub(v) v.Root.Add(New XElement("padding", New String("x"c, 30000))))
+        Dim root = XDocument.Parse(saved).Root
+        Assert.Equal("90000", root.Element("storeData").Element("price").Value)
+        Assert.Equal("Renamed Tractor", root.Element("storeData").Element("name").Value)
+        Assert.Equal("45", root.Element("storeData").Element("dailyUpkeep").Value)
+        Assert.Equal("300", root.Element("fillUnits").Element("fillUnit").@capacity)
+        Assert.Equal("150", root.Element("specs").Element("power").Value)
         Assert.Contains("Top speed > 40 km/h", saved)
         Assert.DoesNotContain("&gt;", saved)
+
+        ' A file without declaration and fill units saves too.
+        saved = Save(Sub(v)
+                         v.Declaration = Nothing
+                         v.Root.Element("fillUnits").Remove()
+                     End Sub)
+        Assert.Equal("90000", XDocument.Parse(saved).Root.Element("storeData").Element("price").Value)
     End Sub
 
     <Fact>
@@ -134,7 +164,7 @@ Public Class ModStudioTests
                 Dim button = pick(form)
                 form.TabControl1.SelectedTab = CType(button.Parent, TabPage)
                 form.FolderBrowserDialog2.SelectedPath = game
-                Answering(Sub() button.PerformClick())
+                Assert.Equal({"Dialog"}, Answering(Sub() button.PerformClick()))
                 Assert.Equal(game, form.TextBox1.Text)
                 Assert.Equal(game, form.TextBox2.Text)
                 Assert.Equal(game, MySettings.Default.lspath)
