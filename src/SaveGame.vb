@@ -96,18 +96,22 @@ Public Class SaveGame
 
             ' The egg count comes from numActivePickupObjects.
             eggs.Value = GetxmlAttribute("Animals_chicken", "numActivePickupObjects")
+            ' Speichern writes into the savegame chosen here.
+            Button5.Enabled = True
 
 
         End If
     End Sub
 
     ''' <summary>
-    ''' Red marks "no savegame chosen" and "not saved"; Button3 turns modselect green.
+    ''' Red marks "no savegame chosen" and "not saved"; Button3 turns modselect green and enables
+    ''' Speichern.
     ''' </summary>
     Private Sub SaveGame_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         modselect.ForeColor = Color.Red
 
         ifsave.ForeColor = Color.Red
+        Button5.Enabled = False
 
     End Sub
 
@@ -123,10 +127,11 @@ Public Class SaveGame
 
         Dim cplcowwater As XDocument = XDocument.Load(FolderBrowserDialog1.SelectedPath + "/vehicles.xml")
 
-        cplcowwater...<careerVehicles>.<onCreateLoadedObject>.<saveIdAnimals_cow>.<fillTypewater>.Value = num_water_cow.ToString
+        ' saveId and fillType are attributes; the cow water's level is its tipTriggerFillLevel's fillLevel.
+        cplcowwater...<careerVehicles>.<onCreateLoadedObject>.Where(Function(o) o.@saveId = "Animals_cow").<tipTriggerFillLevel>.Where(Function(t) t.@fillType = "water").@fillLevel = num_water_cow.Value.ToString
+        cplcowwater.Save(FolderBrowserDialog1.SelectedPath + "/vehicles.xml")
 
-
-        ifsave.ForeColor = Color.Red
+        ifsave.ForeColor = Color.Green
     End Sub
 
     ''' <summary>
@@ -163,9 +168,8 @@ Public Class SaveGame
         Return 9999
     End Function
     ''' <summary>
-    ''' Returns the first onCreateLoadedObject whose saveId equals safeid. With no match,
-    ''' XElement.Parse("") throws an XmlException, so every caller fails instead of getting an empty
-    ''' element.
+    ''' Returns the first onCreateLoadedObject whose saveId equals safeid. With no match (a savegame
+    ''' without that building) it returns an empty element, so the callers find nothing in it.
     ''' </summary>
     Public Function GetXmlScheisse(ByVal safeid As String) As XElement
         Dim reader As XDocument = XDocument.Load(FolderBrowserDialog1.SelectedPath + "/vehicles.xml")
@@ -181,7 +185,7 @@ Public Class SaveGame
                 End If
             End If
         Next
-        Return XElement.Parse("")
+        Return New XElement("onCreateLoadedObject")
     End Function
     Public Function GetxmlAttribute(ByVal safeid As String, ByVal attribute As String) As Integer
 
@@ -189,18 +193,19 @@ Public Class SaveGame
 
         Dim valAttr As XAttribute = xmlele.Attribute(attribute)
         ' The XAttribute-to-Integer conversion parses with XmlConvert. Text like "12.5" throws
-        ' instead of rounding, and a missing attribute throws ArgumentNullException.
-        Return CInt(valAttr)
+        ' instead of rounding; a missing attribute gives 0.
+        Return If(CType(valAttr, Integer?), 0)
     End Function
 
     ''' <summary>
-    ''' The element belongs to the document loaded inside GetXmlScheisse for this call. A missing
-    ''' attribute throws; otherwise the result is always True.
+    ''' The element belongs to the document loaded inside GetXmlScheisse for this call, which is saved
+    ''' back to vehicles.xml. A missing attribute throws; otherwise the result is always True.
     ''' </summary>
     Public Function SetxmlAttribute(ByVal safeid As String, ByVal attribute As String, ByVal value As String) As Boolean
         Dim xmlele = GetXmlScheisse(safeid)
 
         xmlele.Attribute(attribute).SetValue(value)
+        xmlele.Document.Save(FolderBrowserDialog1.SelectedPath + "/vehicles.xml")
 
         Return True
     End Function
@@ -241,6 +246,7 @@ Public Class SaveGame
                     If Not value Is "" Then
                         MsgBox("DEBUG: safid= " + safeid + " filltype= " + fillType + " value= " + value)
                         childElement.Attribute("fillLevel").SetValue(value)
+                        xmlele.Document.Save(FolderBrowserDialog1.SelectedPath + "/vehicles.xml")
                         Return True
                     End If
                 End If
@@ -270,6 +276,7 @@ Public Class SaveGame
         Dim milkellement = xmlele.Element(element)
 
         milkellement.Attribute("fillLevel").SetValue(value)
+        xmlele.Document.Save(FolderBrowserDialog1.SelectedPath + "/vehicles.xml")
         Return True
     End Function
 

@@ -1,14 +1,15 @@
 Public Class SaveGameTests
 
     ''' <summary>
-    ''' Opens SaveGame on a copy of stubs/savegame, changed by edit, and presses Savegame Hinzufügen.
+    ''' Opens SaveGame on a copy of stubs/savegame, with the root of file changed by edit, and presses
+    ''' Savegame Hinzufügen.
     ''' </summary>
-    Private Shared Function Load(Optional edit As Action(Of XElement) = Nothing) As SaveGame
+    Private Shared Function Load(Optional edit As Action(Of XElement) = Nothing, Optional file As String = "careerSavegame.xml") As SaveGame
         Dim folder = CopyStubs("savegame")
         If edit IsNot Nothing Then
-            Dim career = XDocument.Load(folder & "/careerSavegame.xml")
+            Dim career = XDocument.Load(folder & "/" & file)
             edit(career.Root)
-            career.Save(folder & "/careerSavegame.xml")
+            career.Save(folder & "/" & file)
         End If
         Dim form As New SaveGame()
         form.Show()
@@ -48,6 +49,18 @@ Public Class SaveGameTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SavegameWithoutSheepAndPigsLoadsThemAsMissing()
+        Using form = Load(Sub(vehicles) vehicles.Elements().Where(Function(o) o.@saveId = "Animals_sheep" OrElse o.@saveId = "Animals_pig").Remove(),
+                          "vehicles.xml")
+            Assert.Equal(12, form.num_cow_cow.Value)
+            Assert.Equal(0, form.num_sheep_sheep0.Value)
+            Assert.Equal(9999, form.num_sheep_water.Value)
+            Assert.Equal(0, form.num_pig_manure.Value)
+            Assert.Equal(9999, form.num_pig_wheat.Value)
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("false", "1", "3.5", "Verkehr: false", "Level: Leicht", 4)>
     <InlineData("true", "3", "2.5", "Verkehr: Aktiviert", "Level: Schwer", 2)>
@@ -71,7 +84,6 @@ Public Class SaveGameTests
             Assert.Equal(9999, form.GetFruit("Storage_storage1", "oat"))
             Assert.Equal(9999, form.GetAnimal("Animals_cow", "oat"))
             Assert.Equal(0, form.GetAnimalExtra("Animals_sheep", "fillLevelMilk"))
-            Assert.ThrowsAny(Of Xml.XmlException)(Function() form.GetXmlScheisse("Animals_horse"))
             Dim vehicles = XDocument.Load(form.FolderBrowserDialog1.SelectedPath & "/vehicles.xml")
             vehicles.Root.Elements().Last().SetAttributeValue("numAnimals0", "12.5")
             vehicles.Save(form.FolderBrowserDialog1.SelectedPath & "/vehicles.xml")
@@ -80,17 +92,18 @@ Public Class SaveGameTests
     End Sub
 
     <Fact>
-    Public Sub SettersAndSpeichernLeaveVehiclesXmlAsItWas()
+    Public Sub SpeichernWritesTheCowWaterIntoVehiclesXml()
+        Using unloaded As New SaveGame()
+            unloaded.Show()
+            Assert.False(unloaded.Button5.Enabled)
+        End Using
         Using form = Load()
             Dim file = form.FolderBrowserDialog1.SelectedPath & "/vehicles.xml"
-            Dim before = IO.File.ReadAllText(file)
-            Answering(Sub() Assert.True(form.SetAnimal("Animals_cow", "water", "50")))
-            Assert.True(form.SetxmlAttribute("Animals_cow", "numAnimals0", "50"))
-            Assert.True(form.SetAnimalExtra("Animals_cow", "fillLevelMilk", "50"))
             form.num_water_cow.Value = 50
             form.Button5.PerformClick()
-            Assert.Equal(before, IO.File.ReadAllText(file))
-            Assert.Equal(Color.Red, form.ifsave.ForeColor)
+            Dim levels = XDocument.Load(file)...<tipTriggerFillLevel>.Where(Function(t) t.@fillType = "water").Select(Function(t) t.@fillLevel)
+            Assert.Equal({"50", "303", "412"}, levels)
+            Assert.Equal(Color.Green, form.ifsave.ForeColor)
         End Using
     End Sub
 End Class
