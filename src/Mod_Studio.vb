@@ -244,9 +244,6 @@ Public Class Mod_Studio
                 ' Speichern writes num_ps back to specs/power, so it holds the file's value.
                 num_ps.Value = CInt(docxml.Descendants("vehicle").Elements("specs").Elements("power").Value)
 
-                Dim docxml2 As XDocument
-                docxml2 = XDocument.Load(FolderBrowserDialog1.SelectedPath & "/" & ersterwert)
-
                 ' The check compares the display text, so the label prefix must stay exactly
                 ' "Leicht: " for the 0 case to be caught.
                 If easy.Text = "Leicht: 0" Then
@@ -557,8 +554,7 @@ Public Class Mod_Studio
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ' path_save holds the full path to the vehicle XML built in Button3_Click_1. It is empty
         ' until a mod has been loaded.
-        Dim doc = XDocument.Load(path_save.Text.ToString)
-        Dim refr = doc
+        Dim doc = XDocument.Load(path_save.Text)
 
         Label27.Visible = True
         ' Timer2 runs for 20000 ms, then hides the "(Bitte warten)" hint and turns itself off, so
@@ -571,13 +567,11 @@ Public Class Mod_Studio
         doc.Descendants("vehicle").Elements("storeData").Elements("price").Value = num_price.Value.ToString
         doc.Descendants("vehicle").Elements("storeData").Elements("lifetime").Value = num_lifetime.Value.ToString
         doc.Descendants("vehicle").Elements("storeData").Elements("dailyUpkeep").Value = num_paytoday.Value.ToString
-        doc.Descendants("vehicle").Elements("storeData").Elements("name").Value = txt_modname.Text.ToString
+        doc.Descendants("vehicle").Elements("storeData").Elements("name").Value = txt_modname.Text
         doc.Descendants("vehicle").Elements("storeData").Elements("specs").Elements("neededPower").Value = num_needpower.Value.ToString
         doc.Descendants("vehicle").Elements("specs").Elements("power").Value = num_ps.Value.ToString
 
-        ' refr points to the same XDocument as doc, so the capacity change made here is part of
-        ' the doc.Save below.
-        Dim parent = refr.Elements("vehicle").Elements("fillUnits").Elements("fillUnit").FirstOrDefault
+        Dim parent = doc.Elements("vehicle").Elements("fillUnits").Elements("fillUnit").FirstOrDefault
         If parent Is Nothing Then
         Else
             Dim attributes As XAttribute
@@ -585,8 +579,7 @@ Public Class Mod_Studio
             If attributes Is Nothing Then
                 num_capacity.Enabled = False
             Else
-                Dim wert As String = num_capacity.Value.ToString
-                attributes.Value = wert
+                attributes.Value = num_capacity.Value.ToString
             End If
         End If
 
@@ -598,7 +591,7 @@ Public Class Mod_Studio
             ' none, the exception is swallowed and the save goes on.
             myvehicle = doc.Element("vehicle")
             myvehicle_name = myvehicle.Element("name")
-            myvehicle_name.Value = txt_modname.Text.ToString
+            myvehicle_name.Value = txt_modname.Text
         Catch ex As Exception
 
         End Try
@@ -611,12 +604,10 @@ Public Class Mod_Studio
 
         ' TextBox3 is hidden and only holds the saved file's text for the replace pass below.
         TextBox3.Text = File.ReadAllText(path_save.Text)
-        Dim zeichen As String = "&gt;"
         ' doc.Save writes every ">" in text content as "&gt;". This pass turns each one back into
         ' ">" and rewrites the file. The replace covers the whole text, so one iteration does it;
         ' going on for every character would rewrite the whole file once per character.
         For Each a As Char In TextBox3.Text
-            zeichen = a
             Dim source2 As String = TextBox3.Text.Replace("&gt;", ">") 'größer zeichen ersetzen
             TextBox3.Text = source2 'größer zeichen ersetzen
             My.Computer.FileSystem.WriteAllText(path_save.Text, source2, False)
