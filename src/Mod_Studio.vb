@@ -15,9 +15,9 @@ Public Class Mod_Studio
     ''' Error, warning and "Load mod:" counts for the game log. They are reset at the start of every
     ''' scan.
     ''' </summary>
-    Dim zählen As Integer = 0
-    Dim zählen2 As Integer = 0
-    Dim zählen3 As Integer = 0
+    Dim errorCount As Integer = 0
+    Dim warningCount As Integer = 0
+    Dim loadModCount As Integer = 0
 
     Private Sub Mod_Studio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The writer appends ".log", so the file is "ModStudio - log.log", the name Button11_Click
@@ -290,10 +290,10 @@ Public Class Mod_Studio
         ' Active mods live in "mods" and disabled ones in "Deaktivierte mods". Only *.zip files
         ' are listed.
         Dim modDir As New System.IO.DirectoryInfo(TextBox1.Text & "\mods")
-        Dim modDir2 As New System.IO.DirectoryInfo(TextBox1.Text & "\Deaktivierte mods")
+        Dim disabledModDir As New System.IO.DirectoryInfo(TextBox1.Text & "\Deaktivierte mods")
 
         Dim modFileList As System.IO.FileInfo() = modDir.GetFiles("*.zip")
-        Dim deakM As System.IO.FileInfo() = modDir2.GetFiles("*.zip")
+        Dim disabledModFileList As System.IO.FileInfo() = disabledModDir.GetFiles("*.zip")
 
 
         Dim modFile As System.IO.FileInfo
@@ -311,9 +311,9 @@ Public Class Mod_Studio
             CheckedListBox1.SetItemChecked(i, True)
         Next
 
-        For Each modFile2 As System.IO.FileInfo In deakM
+        For Each disabledModFile As System.IO.FileInfo In disabledModFileList
 
-            CheckedListBox1.Items.Add(modFile2.Name)
+            CheckedListBox1.Items.Add(disabledModFile.Name)
 
         Next
 
@@ -445,9 +445,9 @@ Public Class Mod_Studio
         Dim line As String
 
         ListView1.Items.Clear()
-        zählen = 0
-        zählen2 = 0
-        zählen3 = 0
+        errorCount = 0
+        warningCount = 0
+        loadModCount = 0
         ListView1.Items.Add("//SimuTools Scan\\")
         ListView1.Items.Add("//" & Now() & "\\")
         ListView1.Items.Add("//ModStudio17 By Tom.W\\")
@@ -457,15 +457,15 @@ Public Class Mod_Studio
             For Each line In File.ReadLines(TextBox1.Text & "\log.txt")
                 ListView1.Items.Add(line)
                 If line.Contains("Error:") Then
-                    zählen = zählen + 1
+                    errorCount = errorCount + 1
                 End If
 
                 If line.Contains("Warning:") Then
-                    zählen2 = zählen2 + 1
+                    warningCount = warningCount + 1
                 End If
 
                 If line.Contains("Load mod:") Then
-                    zählen3 = zählen3 + 1
+                    loadModCount = loadModCount + 1
                 End If
 
             Next
@@ -473,7 +473,7 @@ Public Class Mod_Studio
             NotifyIcon1.BalloonTipTitle = "Scan Abgeschlossen"
             ' Total counts the three header lines too. For example, a 100-line log gives Total
             ' 103.
-            NotifyIcon1.BalloonTipText = "Gefundene Errors: " & CStr(zählen) & vbNewLine & "Gefundene Warnings: " & CStr(zählen2) & vbNewLine & "Gefundene Load Mod: " & CStr(zählen3) & vbNewLine & "Total: " & CStr(ListView1.Items.Count)
+            NotifyIcon1.BalloonTipText = "Gefundene Errors: " & CStr(errorCount) & vbNewLine & "Gefundene Warnings: " & CStr(warningCount) & vbNewLine & "Gefundene Load Mod: " & CStr(loadModCount) & vbNewLine & "Total: " & CStr(ListView1.Items.Count)
             NotifyIcon1.ShowBalloonTip(60000)
         Else
             For Each line In File.ReadLines(IO.Path.Combine(Application.StartupPath, "ModStudio - log.log"))
