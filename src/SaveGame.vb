@@ -5,7 +5,6 @@ Public Class SaveGame
 
         If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             modselect.ForeColor = Color.Green
-            modselect.ForeColor = Color.Green
 
             ' The chosen folder must hold careerSavegame.xml; XDocument.Load throws if the file is
             ' missing.
@@ -171,7 +170,7 @@ Public Class SaveGame
     ''' Returns the first onCreateLoadedObject whose saveId equals safeid. With no match (a savegame
     ''' without that building) it returns an empty element, so the callers find nothing in it.
     ''' </summary>
-    Public Function GetXmlScheisse(ByVal safeid As String) As XElement
+    Public Function GetLoadedObject(ByVal safeid As String) As XElement
         Dim reader As XDocument = XDocument.Load(FolderBrowserDialog1.SelectedPath + "/vehicles.xml")
 
         For Each element As XElement In reader.Descendants("onCreateLoadedObject")
@@ -189,7 +188,7 @@ Public Class SaveGame
     End Function
     Public Function GetxmlAttribute(ByVal safeid As String, ByVal attribute As String) As Integer
 
-        Dim xmlele = GetXmlScheisse(safeid)
+        Dim xmlele = GetLoadedObject(safeid)
 
         Dim valAttr As XAttribute = xmlele.Attribute(attribute)
         ' The XAttribute-to-Integer conversion parses with XmlConvert. Text like "12.5" throws
@@ -198,11 +197,11 @@ Public Class SaveGame
     End Function
 
     ''' <summary>
-    ''' The element belongs to the document loaded inside GetXmlScheisse for this call, which is saved
+    ''' The element belongs to the document loaded inside GetLoadedObject for this call, which is saved
     ''' back to vehicles.xml. A missing attribute throws; otherwise the result is always True.
     ''' </summary>
     Public Function SetxmlAttribute(ByVal safeid As String, ByVal attribute As String, ByVal value As String) As Boolean
-        Dim xmlele = GetXmlScheisse(safeid)
+        Dim xmlele = GetLoadedObject(safeid)
 
         xmlele.Attribute(attribute).SetValue(value)
         xmlele.Document.Save(FolderBrowserDialog1.SelectedPath + "/vehicles.xml")
@@ -217,7 +216,7 @@ Public Class SaveGame
     ''' </summary>
     Public Function GetAnimal(ByVal safeid As String, ByVal fillType As String) As Integer
 
-        Dim xmlele = GetXmlScheisse(safeid)
+        Dim xmlele = GetLoadedObject(safeid)
 
         For Each childElement As XElement In xmlele.Descendants("tipTriggerFillLevel")
             Dim childAttr As XAttribute
@@ -236,7 +235,7 @@ Public Class SaveGame
 
     Public Function SetAnimal(ByVal safeid As String, ByVal fillType As String, ByVal value As String) As Boolean
 
-        Dim xmlele = GetXmlScheisse(safeid)
+        Dim xmlele = GetLoadedObject(safeid)
 
         For Each childElement As XElement In xmlele.Descendants("tipTriggerFillLevel")
             Dim childAttr As XAttribute
@@ -261,21 +260,16 @@ Public Class SaveGame
     ''' </summary>
     Public Function GetAnimalExtra(ByVal safeid As String, ByVal element As String) As Integer
 
-        Dim xmlele = GetXmlScheisse(safeid)
-        Dim milkellement = xmlele.Elements(element)
+        Dim xmlele = GetLoadedObject(safeid)
 
-        Dim milkellement2 = milkellement.Select(Function(d) d.Attribute("fillLevel").Value)
-
-        Return milkellement2.FirstOrDefault
+        Return xmlele.Elements(element).Select(Function(d) d.Attribute("fillLevel").Value).FirstOrDefault
     End Function
 
     Public Function SetAnimalExtra(ByVal safeid As String, ByVal element As String, ByVal value As String) As Boolean
 
-        Dim xmlele = GetXmlScheisse(safeid)
-        ' Element returns the first direct child or Nothing; Nothing makes the next line throw.
-        Dim milkellement = xmlele.Element(element)
-
-        milkellement.Attribute("fillLevel").SetValue(value)
+        Dim xmlele = GetLoadedObject(safeid)
+        ' Element returns the first direct child or Nothing, and Nothing throws here.
+        xmlele.Element(element).Attribute("fillLevel").SetValue(value)
         xmlele.Document.Save(FolderBrowserDialog1.SelectedPath + "/vehicles.xml")
         Return True
     End Function
