@@ -9,8 +9,8 @@ Public Class Console
         If ModCheckFolder1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim path As String = Replace(Replace(ModCheckFolder1.FileName, ModCheckFolder1.SafeFileName, ""), "/", "\")
             MsgBox(path)
-            Dim aa$ = explode2String(path, "\", 2)
-            MsgBox(aa)
+            Dim parentFolder$ = explode2String(path, "\", 2)
+            MsgBox(parentFolder)
             CheckFile(ModCheckFolder1.FileName)
         End If
 
@@ -36,21 +36,21 @@ Public Class Console
         For Each item As XElement In xdoc.Descendants("File")
             ' Without a filename attribute this is Nothing, and .Value throws.
             Dim filenLink As XAttribute = item.Attribute("filename")
-            Dim ss$ = path & Replace(filenLink.Value, "/", "\")
-            Dim aa% = InStr(1, ss, "..\", CompareMethod.Text)
+            Dim reference$ = path & Replace(filenLink.Value, "/", "\")
+            Dim parentStep% = InStr(1, reference, "..\", CompareMethod.Text)
 
-            If aa = 0 Then
+            If parentStep = 0 Then
             Else
                 ' Each "..\" drops the folder before it, so the reference keeps its real folder.
-                Do While aa > 0
-                    ss = explode2String(Strings.Left(ss, aa - 1), "\", 2) & Mid(ss, aa + 3)
-                    aa = InStr(1, ss, "..\", CompareMethod.Text)
+                Do While parentStep > 0
+                    reference = explode2String(Strings.Left(reference, parentStep - 1), "\", 2) & Mid(reference, parentStep + 3)
+                    parentStep = InStr(1, reference, "..\", CompareMethod.Text)
                 Loop
             End If
             ' Cutting the folder prefix leaves each reference inside the model's folder relative to
             ' it; one outside it keeps its full path.
-            ss = Replace(ss, path, "")
-            MsgBox(ss)
+            reference = Replace(reference, path, "")
+            MsgBox(reference)
         Next
         Return False
     End Function
